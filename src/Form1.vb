@@ -47,7 +47,7 @@ Public Class Form1
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Dim pi As Double = 3.141592653589793  '圓周率PI
-        Dim Wt As Double  '水比重 WT(kN/m^3)
+        Dim Wt As Double  '牆高 Wt=H-ts (m), height of the walls above the slab
         Dim Lyaw As Double, Peri As Double, DraftD As Double, Lryaw As Double, Rrestore As Double
         Dim Nt As Double, Wref As Double
         Dim SgAreaB As Double, Zg0 As Double, Zg1 As Double, Zg2 As Double, Zg3 As Double, Zg4 As Double, Zg5 As Double, Zg6 As Double, Zgrav As Double
@@ -79,13 +79,10 @@ Public Class Form1
         SlabT = Double.Parse(DepthSlab.Text)
         AngleDeg = Double.Parse(Angle.Text)
         Heightin = Double.Parse(HeightH1.Text)
-        ' A ballast height of zero hides the second result column. Only the reset button makes it
-        ' visible again, so a later run with ballast stays hidden until reset.
-        If Heightin = 0 Then
-            Draft2.Visible = False : PeriodRoll2.Visible = False : Metacenter2.Visible = False : Restore2.Visible = False : Gravity2.Visible = False : Stable2.Visible = False
-            Label28.Visible = False : Label34.Visible = False : Label13.Visible = False : Label32.Visible = False : Label14.Visible = False : Label8.Visible = False : Label9.Visible = False
-
-        End If
+        Wt = Height - SlabT
+        ' A ballast height of zero hides the second result column; a run with ballast shows it.
+        Draft2.Visible = Heightin <> 0 : PeriodRoll2.Visible = Heightin <> 0 : Metacenter2.Visible = Heightin <> 0 : Restore2.Visible = Heightin <> 0 : Gravity2.Visible = Heightin <> 0 : Stable2.Visible = Heightin <> 0
+        Label28.Visible = Heightin <> 0 : Label34.Visible = Heightin <> 0 : Label13.Visible = Heightin <> 0 : Label32.Visible = Heightin <> 0 : Label14.Visible = Heightin <> 0 : Label8.Visible = Heightin <> 0 : Label9.Visible = Heightin <> 0
         ' Clear cell width across B. Example: B=10, t0=0.4, N=2, ti=0.2 gives 8.8/3 ≈ 2.93.
         AreaBottom = (Width - 2 * OutWallT - CountN * WallT) / (CountN + 1)  '單格底部正方形面積
         SgAreaB = (Lenght - 2 * OutWallT - CountM * WallT) / (CountM + 1) '單格量高度之底面積

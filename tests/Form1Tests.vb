@@ -52,4 +52,37 @@ Public Class Form1Tests
         Assert.That(Texts("gamaRC", "GamaQ", "Coner", "DepthWall", "DepthOutW", "DepthSlab", "Angle"), [Is].EqualTo({"24", "10.1", "0.15", "0.15", "0.15", "0.15", "5"}))
         Assert.That(Column2Visible(), [Is].All.True)
     End Sub
+
+    <Test>
+    Public Sub WithoutBallastShowsColumn1AndHidesColumn2()
+        Calculate("10", "10", "20", "3", "2", "0.15", "0.2", "0.4", "0.5", "5", "0")
+        Assert.That(Column(1), [Is].EqualTo("17.12 5.37 0.11 108.35 4.12 安  定"))
+        Assert.That(Column2Visible(), [Is].All.False)
+    End Sub
+
+    <Test>
+    Public Sub BallastAfterARunWithoutShowsColumn2()
+        Calculate("10", "10", "20", "3", "2", "0.15", "0.2", "0.4", "0.5", "5", "0")
+        Calculate("10", "10", "20", "3", "2", "0.15", "0.2", "0.4", "0.5", "5", "2")
+        Assert.That(Column(1), [Is].EqualTo("17.12 5.37 0.11 108.35 4.12 安  定"))
+        Assert.That(Column(2), [Is].EqualTo("5.53 7.01 1.10 1356.90 3.51 安  定"))
+        Assert.That(Column2Visible(), [Is].All.True)
+    End Sub
+
+    <Test>
+    Public Sub AngleOver5TakesTheWedgeRestoringMoment()
+        Calculate("10", "10", "20", "3", "2", "0.15", "0.2", "0.4", "0.5", "10", "0")
+        Assert.That(Column(1), [Is].EqualTo("17.12 5.37 0.11 260.96 4.12 安  定"))
+    End Sub
+
+    <Test>
+    Public Sub TallNarrowCaissonIsUnstable()
+        Calculate("20", "5", "10", "1", "1", "0.15", "0.2", "0.4", "0.5", "5", "0")
+        Assert.That(Column(1), [Is].EqualTo("NaN 14.36 -2.08 -1314.35 9.40 不安定"))
+    End Sub
+
+    <Test>
+    Public Sub EmptyBoxThrowsFormatException()
+        Assert.Throws(Of FormatException)(Sub() Calculate("", "10", "20", "3", "2", "0.15", "0.2", "0.4", "0.5", "5", "0"))
+    End Sub
 End Class
