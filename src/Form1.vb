@@ -64,21 +64,26 @@ Public Class Form1
 
         ' Water unit weight is fixed here for buoyancy; GamaQ only weighs the ballast.
         Wref = 10.1  '海水比重 kN/m^3
-        ' Double.Parse throws on empty or non-numeric text, so every box needs a number, HeightH1
-        ' too (use 0 for no ballast).
-        Height = Double.Parse(HeightH.Text)
-        Width = Double.Parse(widthB.Text)
-        Lenght = Double.Parse(LenghtL.Text)
-        gRC = Double.Parse(gamaRC.Text)
-        gQ = Double.Parse(GamaQ.Text)
-        CountM = Double.Parse(NumM.Text)
-        CountN = Double.Parse(NumN.Text)
-        ConerT = Double.Parse(Coner.Text)
-        WallT = Double.Parse(DepthWall.Text)
-        OutWallT = Double.Parse(DepthOutW.Text)
-        SlabT = Double.Parse(DepthSlab.Text)
-        AngleDeg = Double.Parse(Angle.Text)
-        Heightin = Double.Parse(HeightH1.Text)
+        ' Every box needs a number, HeightH1 too (use 0 for no ballast); an empty or non-numeric box
+        ' shows a message and nothing is computed.
+        Try
+            Height = Double.Parse(HeightH.Text)
+            Width = Double.Parse(widthB.Text)
+            Lenght = Double.Parse(LenghtL.Text)
+            gRC = Double.Parse(gamaRC.Text)
+            gQ = Double.Parse(GamaQ.Text)
+            CountM = Double.Parse(NumM.Text)
+            CountN = Double.Parse(NumN.Text)
+            ConerT = Double.Parse(Coner.Text)
+            WallT = Double.Parse(DepthWall.Text)
+            OutWallT = Double.Parse(DepthOutW.Text)
+            SlabT = Double.Parse(DepthSlab.Text)
+            AngleDeg = Double.Parse(Angle.Text)
+            Heightin = Double.Parse(HeightH1.Text)
+        Catch ex As FormatException
+            MessageBox.Show("請在每一格輸入數字（不加水時 H1 輸入 0）")
+            Exit Sub
+        End Try
         Wt = Height - SlabT
         ' A ballast height of zero hides the second result column; a run with ballast shows it.
         Draft2.Visible = Heightin <> 0 : PeriodRoll2.Visible = Heightin <> 0 : Metacenter2.Visible = Heightin <> 0 : Restore2.Visible = Heightin <> 0 : Gravity2.Visible = Heightin <> 0 : Stable2.Visible = Heightin <> 0
@@ -103,7 +108,7 @@ Public Class Form1
         Zg2 = SlabT + (Height - SlabT) / 2
         Zg3 = SlabT + (Height - SlabT) / 2
         Zg4 = SlabT / 2   'Z2=tf/2
-        Zg5 = SlabT + ConerT * ConerT * 2 / 3
+        Zg5 = SlabT + ConerT / 3
         Zg6 = SlabT + (Height - SlabT) / 2
 
         '排水體積力矩

@@ -56,7 +56,7 @@ Public Class Form1Tests
     <Test>
     Public Sub WithoutBallastShowsColumn1AndHidesColumn2()
         Calculate("10", "10", "20", "3", "2", "0.15", "0.2", "0.4", "0.5", "5", "0")
-        Assert.That(Column(1), [Is].EqualTo("17.12 5.37 0.11 108.35 4.12 安  定"))
+        Assert.That(Column(1), [Is].EqualTo("17.13 5.37 0.11 108.20 4.12 安  定"))
         Assert.That(Column2Visible(), [Is].All.False)
     End Sub
 
@@ -64,25 +64,36 @@ Public Class Form1Tests
     Public Sub BallastAfterARunWithoutShowsColumn2()
         Calculate("10", "10", "20", "3", "2", "0.15", "0.2", "0.4", "0.5", "5", "0")
         Calculate("10", "10", "20", "3", "2", "0.15", "0.2", "0.4", "0.5", "5", "2")
-        Assert.That(Column(1), [Is].EqualTo("17.12 5.37 0.11 108.35 4.12 安  定"))
-        Assert.That(Column(2), [Is].EqualTo("5.53 7.01 1.10 1356.90 3.51 安  定"))
+        Assert.That(Column(1), [Is].EqualTo("17.13 5.37 0.11 108.20 4.12 安  定"))
+        Assert.That(Column(2), [Is].EqualTo("5.53 7.01 1.10 1356.75 3.51 安  定"))
         Assert.That(Column2Visible(), [Is].All.True)
     End Sub
 
     <Test>
     Public Sub AngleOver5TakesTheWedgeRestoringMoment()
         Calculate("10", "10", "20", "3", "2", "0.15", "0.2", "0.4", "0.5", "10", "0")
-        Assert.That(Column(1), [Is].EqualTo("17.12 5.37 0.11 260.96 4.12 安  定"))
+        Assert.That(Column(1), [Is].EqualTo("17.13 5.37 0.11 260.66 4.12 安  定"))
     End Sub
 
     <Test>
     Public Sub TallNarrowCaissonIsUnstable()
         Calculate("20", "5", "10", "1", "1", "0.15", "0.2", "0.4", "0.5", "5", "0")
-        Assert.That(Column(1), [Is].EqualTo("NaN 14.36 -2.08 -1314.35 9.40 不安定"))
+        Assert.That(Column(1), [Is].EqualTo("NaN 14.36 -2.08 -1314.40 9.40 不安定"))
     End Sub
 
     <Test>
-    Public Sub EmptyBoxThrowsFormatException()
-        Assert.Throws(Of FormatException)(Sub() Calculate("", "10", "20", "3", "2", "0.15", "0.2", "0.4", "0.5", "5", "0"))
+    Public Sub CalculateAfterResetShowsAMessageAndComputesNothing()
+        Dim messages As Integer
+        Dim closer As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler closer.Tick, Sub()
+                                    For Each message In Application.OpenForms.OfType(Of Form)().Where(Function(form) form IsNot Window).ToArray()
+                                        messages += 1 : message.Close()
+                                    Next
+                                End Sub
+        CType(Window.Controls("Button2"), Button).PerformClick()
+        CType(Window.Controls("Button4"), Button).PerformClick()
+        closer.Dispose()
+        Assert.That(messages, [Is].EqualTo(1))
+        Assert.That(Column(1).Trim(), [Is].Empty)
     End Sub
 End Class
