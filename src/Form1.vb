@@ -46,7 +46,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim pi As Double = 3.141592653589793  '圓周率PI
+        Dim pi As Double = Math.PI  '圓周率PI
         Dim Wt As Double  '牆高 Wt=H-ts (m), height of the walls above the slab
         Dim Lyaw As Double, Peri As Double, DraftD As Double, Lryaw As Double, Rrestore As Double
         Dim Nt As Double, Wref As Double
