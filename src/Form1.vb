@@ -48,17 +48,17 @@ Public Class Form1
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Dim pi As Double = Math.PI  '圓周率PI
         Dim Wt As Double  '牆高 Wt=H-ts (m), height of the walls above the slab
-        Dim Lyaw As Double, Peri As Double, DraftD As Double, Lryaw As Double, Rrestore As Double
+        Dim Draft As Double, GyrationRadius As Double, RollPeriod As Double, GravityAboveBuoyancy As Double, Rrestore As Double
         Dim Nt As Double, Wref As Double
         Dim SgAreaB As Double, Zg0 As Double, Zg1 As Double, Zg2 As Double, Zg3 As Double, Zg4 As Double, Zg5 As Double, Zg6 As Double, Zgrav As Double
-        Dim AreaBottom As Double, VoLup As Double, VoLup1 As Double, Hsubs As Double
+        Dim AreaBottom As Double, VoLup As Double, VoLup1 As Double, Freeboard As Double
         Dim BList As Double, BList1 As Double, BList2 As Double, BList3 As Double, BList4 As Double, BList5 As Double, BList6 As Double,
             BList7 As Double, BList8 As Double, BList9 As Double, BList10 As Double, BList11 As Double, BList12 As Double, BList13 As Double
         Dim zref1 As Double, zrefT As Double, Zg1_a As Double
-        Dim Msubs As Double, Mair As Double, Myaw As Double, Lab As Double, Momentsub As Double
+        Dim SubmergedVolume As Double, Mair As Double, MetacentricHeight As Double, Lab As Double, Momentsub As Double
         Dim Height As Double, Lenght As Double, Width As Double, gRC As Double, gQ As Double, CountM As Double, CountN As Double,
             ConerT As Double, WallT As Double, OutWallT As Double, SlabT As Double, AngleDeg As Double, Heightin As Double,
-            Dhead As Double
+            BuoyancyHeight As Double
         Dim Iyg As Double, Iyc As Double, Iyc1 As Double
 
 
@@ -121,25 +121,25 @@ Public Class Form1
         BList13 = BList6 * Zg6
 
         'CRc=I/(Hsub(L x B)Wref)
-        Hsubs = Height - (gRC / Wref) * VoLup / Width / Lenght
-        Lyaw = Height - Hsubs  'tsubs=H-Hsubs
+        Freeboard = Height - (gRC / Wref) * VoLup / Width / Lenght
+        Draft = Height - Freeboard  'tsubs=H-Freeboard
         ' For a box hull, the centre of buoyancy sits at half the draft.
-        Dhead = Lyaw / 2  ' D headroom
-        Msubs = Lyaw * Width * Lenght
+        BuoyancyHeight = Draft / 2
+        SubmergedVolume = Draft * Width * Lenght
         '3.0 平衡安定性基本 Ig Zg  = 1/V[Σ(deltaV*Zg)]
         Zgrav = (BList7 + BList8 + BList9 + BList10 + BList11 + BList12 + BList13) / VoLup
         ' Waterplane second moment about the long axis, B³L/12. Example: B=10, L=20 gives about
         ' 1666.7.
         Iyg = Width * Width * Width * Lenght / 12
-        ' Dividing by the displaced volume gives the metacentric radius; Myaw is then that radius
-        ' minus the gravity-to-buoyancy distance.
-        Iyc = Iyg / Msubs
+        ' Dividing by the displaced volume gives the metacentric radius; MetacentricHeight is then
+        ' that radius minus the gravity-to-buoyancy distance.
+        Iyc = Iyg / SubmergedVolume
         '4.0 假定橫搖時沉箱 t 度 角傾時的 BT與Ro 角傾方向與Zg annoation
-        Lryaw = Zgrav - Dhead
-        Myaw = Iyc - Lryaw
+        GravityAboveBuoyancy = Zgrav - BuoyancyHeight
+        MetacentricHeight = Iyc - GravityAboveBuoyancy
         '安定狀態判定與Ro, tan(0~5°)2022 notation
         If AngleDeg <= 5 Then
-            Rrestore = Myaw * Math.Sin(AngleDeg / 180 * pi) * Wref * Msubs
+            Rrestore = MetacentricHeight * Math.Sin(AngleDeg / 180 * pi) * Wref * SubmergedVolume
         End If
         If AngleDeg > 5 Then
             ' Each wedge is a triangle B/2 wide and (B/2)·tanθ high over length L, so its volume
@@ -147,41 +147,43 @@ Public Class Form1
             Lab = Width * Width / 8 * Math.Tan(AngleDeg / 180 * pi) * Lenght
             ' The two wedge centroids lie B/3 either side of the centre, 2B/3 apart.
             Nt = 2 / 3 * Width
-            Momentsub = Lab * Nt / Msubs
-            Mair = Lryaw * Math.Sin(AngleDeg / 180 * pi)
-            Rrestore = (Momentsub - Mair) * Wref * Msubs
+            Momentsub = Lab * Nt / SubmergedVolume
+            Mair = GravityAboveBuoyancy * Math.Sin(AngleDeg / 180 * pi)
+            Rrestore = (Momentsub - Mair) * Wref * SubmergedVolume
         End If
 
         '5.0 横搖固有週期T時定傾高判斷, δ>5 we wi 補充內容 2022
 
-        Peri = Math.Sqrt(Iyg / (Lenght * Width))  'rk
-        ' DraftD holds the roll period. When Myaw is negative, Math.Sqrt returns NaN, so an
-        ' unstable case shows NaN here.
-        DraftD = 2 * pi * Math.Sqrt(Peri * Peri / (9.8 * Myaw)) 'TR=2π x(IYG/(5:CS N BTG))開根號 9.8=重力加速度 報告書沒用(um)
-        Draft1.Text = Lyaw.ToString("f2")
-        PeriodRoll1.Text = DraftD.ToString("f2")
-        Metacenter1.Text = Myaw.ToString("f2")
+        GyrationRadius = Math.Sqrt(Iyg / (Lenght * Width))  'rk
+        ' When MetacentricHeight is negative, Math.Sqrt returns NaN, so an unstable case shows NaN
+        ' here.
+        RollPeriod = 2 * pi * Math.Sqrt(GyrationRadius * GyrationRadius / (9.8 * MetacentricHeight)) 'TR=2π x(IYG/(5:CS N BTG))開根號 9.8=重力加速度 報告書沒用(um)
+        Draft1.Text = Draft.ToString("f2")
+        PeriodRoll1.Text = RollPeriod.ToString("f2")
+        Metacenter1.Text = MetacentricHeight.ToString("f2")
         Restore1.Text = Rrestore.ToString("f2")
         Gravity1.Text = Zgrav.ToString("f2")
-        If Myaw > 0 Then
+        If MetacentricHeight > 0 Then
             Stable1.Text = "安  定"
         End If
-        ' An exact double equality, so neutral only shows when Myaw computes to exactly zero.
-        If Myaw = 0 Then
+        ' An exact double equality, so neutral only shows when MetacentricHeight computes to exactly
+        ' zero.
+        If MetacentricHeight = 0 Then
             Stable1.Text = "中  立"
         End If
-        If Myaw < 0 Then Stable1.Text = "不安定"
+        If MetacentricHeight < 0 Then Stable1.Text = "不安定"
 
-        ' This block overwrites Lyaw, Msubs, Zgrav and Myaw after column 1 is already written.
+        ' This block overwrites Draft, SubmergedVolume, Zgrav and MetacentricHeight after column 1
+        ' is already written.
         ' With no ballast, column 2 repeats column 1.
         If Heightin <> 0 Then
 
             ' Ballast fills all (M+1)(N+1) cells to height H1.
             VoLup1 = Heightin * AreaBottom * SgAreaB * (CountM + 1) * (CountN + 1)  '有加水排水體積 H1*S(Area page6 )
 
-            Lyaw = (gRC * VoLup + gQ * VoLup1) / (Wref * Width * Lenght) 'Sm=[gIR.NaN.GRC.ΣΓV+γq.NaN.NaN.S(H1-tb)]((γx.L.B)
-            Dhead = Lyaw / 2  ' D headroom
-            Msubs = Lyaw * Width * Lenght
+            Draft = (gRC * VoLup + gQ * VoLup1) / (Wref * Width * Lenght) 'Sm=[gIR.NaN.GRC.ΣΓV+γq.NaN.NaN.S(H1-tb)]((γx.L.B)
+            BuoyancyHeight = Draft / 2
+            SubmergedVolume = Draft * Width * Lenght
             '3.0 平衡安定性基本 Ig Zg  = 1/V[Σ(deltaV*Zg)]
             zref1 = gQ * AreaBottom * SgAreaB * Heightin * (CountM + 1) * (CountN + 1)
             Zg1_a = Heightin / 2 + SlabT
@@ -194,38 +196,38 @@ Public Class Form1
             Iyc1 = AreaBottom * AreaBottom * AreaBottom * SgAreaB / 12
             ' Free-surface correction: each cell's liquid second moment, scaled by gQ/Wref, is
             ' subtracted from the metacentric radius.
-            Iyc = Iyg / Msubs - gQ / Wref * (CountM + 1) * (CountN + 1) * Iyc1 / Msubs
+            Iyc = Iyg / SubmergedVolume - gQ / Wref * (CountM + 1) * (CountN + 1) * Iyc1 / SubmergedVolume
             '4.0 假定橫搖時沉箱Ｔ度 角傾時的 BT與Ro 角傾方向與Zg annoation
-            Lryaw = Zgrav - Dhead
-            Myaw = Iyc - Lryaw
+            GravityAboveBuoyancy = Zgrav - BuoyancyHeight
+            MetacentricHeight = Iyc - GravityAboveBuoyancy
             If AngleDeg <= 5 Then
-                Rrestore = Myaw * Math.Sin(AngleDeg / 180 * pi) * Wref * Msubs
+                Rrestore = MetacentricHeight * Math.Sin(AngleDeg / 180 * pi) * Wref * SubmergedVolume
             End If
             If AngleDeg > 5 Then
                 Lab = Width * Width / 8 * Math.Tan(AngleDeg / 180 * pi) * Lenght
                 Nt = 2 / 3 * Width
-                Momentsub = Lab * Nt / Msubs
-                Mair = Lryaw * Math.Sin(AngleDeg / 180 * pi)
-                Rrestore = (Momentsub - Mair) * Wref * Msubs
+                Momentsub = Lab * Nt / SubmergedVolume
+                Mair = GravityAboveBuoyancy * Math.Sin(AngleDeg / 180 * pi)
+                Rrestore = (Momentsub - Mair) * Wref * SubmergedVolume
             End If
             '5.0 横搖固有週期T時定傾高的計算 橫搖週期公式 deltaV  Vwater 2022 notation
-            Peri = Math.Sqrt(Iyg / (Lenght * Width))
-            DraftD = 2 * pi * Math.Sqrt(Peri * Peri / (9.8 * Myaw)) 'TR=2π x(IYG/(5:CS N BTG))開根號 9.8=重力加速度 報告書沒用(um)
+            GyrationRadius = Math.Sqrt(Iyg / (Lenght * Width))
+            RollPeriod = 2 * pi * Math.Sqrt(GyrationRadius * GyrationRadius / (9.8 * MetacentricHeight)) 'TR=2π x(IYG/(5:CS N BTG))開根號 9.8=重力加速度 報告書沒用(um)
         End If
 
-        Draft2.Text = Lyaw.ToString("f2")
-        PeriodRoll2.Text = DraftD.ToString("f2")
-        Metacenter2.Text = Myaw.ToString("f2")
+        Draft2.Text = Draft.ToString("f2")
+        PeriodRoll2.Text = RollPeriod.ToString("f2")
+        Metacenter2.Text = MetacentricHeight.ToString("f2")
         Restore2.Text = Rrestore.ToString("f2")
         Gravity2.Text = Zgrav.ToString("f2")
 
-        If Myaw > 0 Then
+        If MetacentricHeight > 0 Then
             Stable2.Text = "安  定"
         End If
-        If Myaw = 0 Then
+        If MetacentricHeight = 0 Then
             Stable2.Text = "中  立"
         End If
-        If Myaw < 0 Then
+        If MetacentricHeight < 0 Then
             Stable2.Text = "不安定"
         End If
 
