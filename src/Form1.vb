@@ -50,8 +50,8 @@ Public Class Form1
         Dim Wt As Double  '牆高 Wt=H-ts (m), height of the walls above the slab
         Dim Draft As Double, GyrationRadius As Double, RollPeriod As Double, GravityAboveBuoyancy As Double, Rrestore As Double
         Dim Nt As Double, Wref As Double
-        Dim SgAreaB As Double, Zg0 As Double, Zg1 As Double, Zg2 As Double, Zg3 As Double, Zg4 As Double, Zg5 As Double, Zg6 As Double, Zgrav As Double
-        Dim AreaBottom As Double, VoLup As Double, VoLup1 As Double, Freeboard As Double
+        Dim CellLength As Double, Zg0 As Double, Zg1 As Double, Zg2 As Double, Zg3 As Double, Zg4 As Double, Zg5 As Double, Zg6 As Double, Zgrav As Double
+        Dim CellWidth As Double, VoLup As Double, VoLup1 As Double, Freeboard As Double
         Dim BList As Double, BList1 As Double, BList2 As Double, BList3 As Double, BList4 As Double, BList5 As Double, BList6 As Double,
             BList7 As Double, BList8 As Double, BList9 As Double, BList10 As Double, BList11 As Double, BList12 As Double, BList13 As Double
         Dim zref1 As Double, zrefT As Double, Zg1_a As Double
@@ -89,15 +89,15 @@ Public Class Form1
         Draft2.Visible = Heightin <> 0 : PeriodRoll2.Visible = Heightin <> 0 : Metacenter2.Visible = Heightin <> 0 : Restore2.Visible = Heightin <> 0 : Gravity2.Visible = Heightin <> 0 : Stable2.Visible = Heightin <> 0
         Label28.Visible = Heightin <> 0 : Label34.Visible = Heightin <> 0 : Label13.Visible = Heightin <> 0 : Label32.Visible = Heightin <> 0 : Label14.Visible = Heightin <> 0 : Label8.Visible = Heightin <> 0 : Label9.Visible = Heightin <> 0
         ' Clear cell width across B. Example: B=10, t0=0.4, N=2, ti=0.2 gives 8.8/3 ≈ 2.93.
-        AreaBottom = (Width - 2 * OutWallT - CountN * WallT) / (CountN + 1)  '單格底部正方形面積
-        SgAreaB = (Lenght - 2 * OutWallT - CountM * WallT) / (CountM + 1) '單格量高度之底面積
+        CellWidth = (Width - 2 * OutWallT - CountN * WallT) / (CountN + 1)  '單格淨寬(B向)
+        CellLength = (Lenght - 2 * OutWallT - CountM * WallT) / (CountM + 1)  '單格淨長(L向)
 
         BList = OutWallT * Wt * Width * 2  '計算外壁橫向
         BList1 = OutWallT * Wt * (Lenght - 2 * OutWallT) * 2 '計算外壁長向
         BList2 = WallT * Wt * (Width - 2 * OutWallT) * CountM  '長向隔牆-->(N+1)*m(x,L) ty=((m+t)(N+1)+tN)Wt*(B-m)/(N+1)
         BList3 = WallT * Wt * (Lenght - 2 * OutWallT - WallT * CountM) * CountN   '橫向隔牆-->(M+1)*n(工L) tx=((n+t)(M+1)+tm)Wt*(L-2m)/(M+1)
         BList4 = SlabT * Width * Lenght
-        BList5 = ConerT * ConerT / 2 * (2 * (SgAreaB + AreaBottom)) * (CountM + 1) * (CountN + 1)
+        BList5 = ConerT * ConerT / 2 * (2 * (CellLength + CellWidth)) * (CountM + 1) * (CountN + 1)
         BList6 = ConerT * ConerT / 2 * Wt * 4 * (CountM + 1) * (CountN + 1)
         VoLup = BList + BList1 + BList2 + BList3 + BList4 + BList5 + BList6  '排水體積總計
 
@@ -179,13 +179,13 @@ Public Class Form1
         If Heightin <> 0 Then
 
             ' Ballast fills all (M+1)(N+1) cells to height H1.
-            VoLup1 = Heightin * AreaBottom * SgAreaB * (CountM + 1) * (CountN + 1)  '有加水排水體積 H1*S(Area page6 )
+            VoLup1 = Heightin * CellWidth * CellLength * (CountM + 1) * (CountN + 1)  '有加水排水體積 H1*S(Area page6 )
 
             Draft = (gRC * VoLup + gQ * VoLup1) / (Wref * Width * Lenght) 'Sm=[gIR.NaN.GRC.ΣΓV+γq.NaN.NaN.S(H1-tb)]((γx.L.B)
             BuoyancyHeight = Draft / 2
             SubmergedVolume = Draft * Width * Lenght
             '3.0 平衡安定性基本 Ig Zg  = 1/V[Σ(deltaV*Zg)]
-            zref1 = gQ * AreaBottom * SgAreaB * Heightin * (CountM + 1) * (CountN + 1)
+            zref1 = gQ * CellWidth * CellLength * Heightin * (CountM + 1) * (CountN + 1)
             Zg1_a = Heightin / 2 + SlabT
             zrefT = BList7 + BList8 + BList9 + BList10 + BList11 + BList12 + BList13
             ' Gravity centre is weighted by weight, not volume. Ballast weight zref1 acts at SlabT
@@ -193,7 +193,7 @@ Public Class Form1
             Zgrav = (zrefT * gRC + zref1 * Zg1_a) / (gRC * VoLup + zref1)
 
             Iyg = Width * Width * Width * Lenght / 12
-            Iyc1 = AreaBottom * AreaBottom * AreaBottom * SgAreaB / 12
+            Iyc1 = CellWidth * CellWidth * CellWidth * CellLength / 12
             ' Free-surface correction: each cell's liquid second moment, scaled by gQ/Wref, is
             ' subtracted from the metacentric radius.
             Iyc = Iyg / SubmergedVolume - gQ / Wref * (CountM + 1) * (CountN + 1) * Iyc1 / SubmergedVolume
