@@ -49,13 +49,13 @@ Public Class Form1
         Dim pi As Double = Math.PI  '圓周率PI
         Dim Wt As Double  '牆高 Wt=H-ts (m), height of the walls above the slab
         Dim Draft As Double, GyrationRadius As Double, RollPeriod As Double, GravityAboveBuoyancy As Double, Rrestore As Double
-        Dim Nt As Double, Wref As Double
+        Dim WedgeSpan As Double, Wref As Double
         Dim CellLength As Double, Zg0 As Double, Zg1 As Double, Zg2 As Double, Zg3 As Double, Zg4 As Double, Zg5 As Double, Zg6 As Double, Zgrav As Double
         Dim CellWidth As Double, VoLup As Double, VoLup1 As Double, Freeboard As Double
         Dim BList As Double, BList1 As Double, BList2 As Double, BList3 As Double, BList4 As Double, BList5 As Double, BList6 As Double,
             BList7 As Double, BList8 As Double, BList9 As Double, BList10 As Double, BList11 As Double, BList12 As Double, BList13 As Double
         Dim zref1 As Double, zrefT As Double, Zg1_a As Double
-        Dim SubmergedVolume As Double, Mair As Double, MetacentricHeight As Double, Lab As Double, Momentsub As Double
+        Dim SubmergedVolume As Double, Mair As Double, MetacentricHeight As Double, WedgeVolume As Double, Momentsub As Double
         Dim Height As Double, Lenght As Double, Width As Double, gRC As Double, gQ As Double, CountM As Double, CountN As Double,
             ConerT As Double, WallT As Double, OutWallT As Double, SlabT As Double, AngleDeg As Double, Heightin As Double,
             BuoyancyHeight As Double
@@ -144,10 +144,10 @@ Public Class Form1
         If AngleDeg > 5 Then
             ' Each wedge is a triangle B/2 wide and (B/2)·tanθ high over length L, so its volume
             ' is B²·tanθ·L/8.
-            Lab = Width * Width / 8 * Math.Tan(AngleDeg / 180 * pi) * Lenght
+            WedgeVolume = Width * Width / 8 * Math.Tan(AngleDeg / 180 * pi) * Lenght
             ' The two wedge centroids lie B/3 either side of the centre, 2B/3 apart.
-            Nt = 2 / 3 * Width
-            Momentsub = Lab * Nt / SubmergedVolume
+            WedgeSpan = 2 / 3 * Width
+            Momentsub = WedgeVolume * WedgeSpan / SubmergedVolume
             Mair = GravityAboveBuoyancy * Math.Sin(AngleDeg / 180 * pi)
             Rrestore = (Momentsub - Mair) * Wref * SubmergedVolume
         End If
@@ -204,9 +204,9 @@ Public Class Form1
                 Rrestore = MetacentricHeight * Math.Sin(AngleDeg / 180 * pi) * Wref * SubmergedVolume
             End If
             If AngleDeg > 5 Then
-                Lab = Width * Width / 8 * Math.Tan(AngleDeg / 180 * pi) * Lenght
-                Nt = 2 / 3 * Width
-                Momentsub = Lab * Nt / SubmergedVolume
+                WedgeVolume = Width * Width / 8 * Math.Tan(AngleDeg / 180 * pi) * Lenght
+                WedgeSpan = 2 / 3 * Width
+                Momentsub = WedgeVolume * WedgeSpan / SubmergedVolume
                 Mair = GravityAboveBuoyancy * Math.Sin(AngleDeg / 180 * pi)
                 Rrestore = (Momentsub - Mair) * Wref * SubmergedVolume
             End If
