@@ -54,7 +54,7 @@ Public Class Form1
         Dim CellWidth As Double, VoLup As Double, VoLup1 As Double, Freeboard As Double
         Dim BList As Double, BList1 As Double, BList2 As Double, BList3 As Double, BList4 As Double, BList5 As Double, BList6 As Double,
             BList7 As Double, BList8 As Double, BList9 As Double, BList10 As Double, BList11 As Double, BList12 As Double, BList13 As Double
-        Dim zref1 As Double, zrefT As Double, Zg1_a As Double
+        Dim BallastWeight As Double, zrefT As Double, ZgBallast As Double
         Dim SubmergedVolume As Double, Mair As Double, MetacentricHeight As Double, WedgeVolume As Double, Momentsub As Double
         Dim Height As Double, Lenght As Double, Width As Double, gRC As Double, gQ As Double, CountM As Double, CountN As Double,
             ConerT As Double, WallT As Double, OutWallT As Double, SlabT As Double, AngleDeg As Double, Heightin As Double,
@@ -185,12 +185,11 @@ Public Class Form1
             BuoyancyHeight = Draft / 2
             SubmergedVolume = Draft * Width * Lenght
             '3.0 平衡安定性基本 Ig Zg  = 1/V[Σ(deltaV*Zg)]
-            zref1 = gQ * CellWidth * CellLength * Heightin * (CountM + 1) * (CountN + 1)
-            Zg1_a = Heightin / 2 + SlabT
+            BallastWeight = gQ * CellWidth * CellLength * Heightin * (CountM + 1) * (CountN + 1)
+            ZgBallast = Heightin / 2 + SlabT
             zrefT = BList7 + BList8 + BList9 + BList10 + BList11 + BList12 + BList13
-            ' Gravity centre is weighted by weight, not volume. Ballast weight zref1 acts at SlabT
-            ' + H1/2.
-            Zgrav = (zrefT * gRC + zref1 * Zg1_a) / (gRC * VoLup + zref1)
+            ' Gravity centre is weighted by weight, not volume. BallastWeight acts at SlabT + H1/2.
+            Zgrav = (zrefT * gRC + BallastWeight * ZgBallast) / (gRC * VoLup + BallastWeight)
 
             Iyg = Width * Width * Width * Lenght / 12
             Iyc1 = CellWidth * CellWidth * CellWidth * CellLength / 12
